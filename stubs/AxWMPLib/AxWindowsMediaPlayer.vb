@@ -38,8 +38,7 @@ Public Class AxWindowsMediaPlayer
             Else
                 entries.Add(value)
             End If
-            current = 0
-            Change("Playing", current)
+            Change("Playing", 0)
         End Set
     End Property
 
