@@ -20,7 +20,7 @@ Public Class Form1Tests
 
     <Fact>
     Public Sub OpenShowsThePathAsTitleAndPlaysIt()
-        Dim file = WriteFiles("song.mp3")(0)
+        Dim file = WriteFile("song.mp3")
         Using form As New Form1()
             form.Show()
             ClickOpen(form, file)
@@ -46,7 +46,7 @@ Public Class Form1Tests
             form.Show()
             form.ToolStripButton2.PerformClick()
             Assert.Equal("", form.AxWindowsMediaPlayer1.status)
-            ClickOpen(form, WriteFiles("song.mp3")(0))
+            ClickOpen(form, WriteFile("song.mp3"))
             form.ToolStripButton3.PerformClick()
             Assert.Equal("Paused: song.mp3", form.AxWindowsMediaPlayer1.status)
             form.ToolStripButton2.PerformClick()
@@ -60,7 +60,7 @@ Public Class Form1Tests
 
     <Fact>
     Public Sub PreviousAndNextStepThroughThePlaylistKeepingThePlayState()
-        Dim list = WriteFiles("list.m3u")(0)
+        Dim list = WriteFile("list.m3u")
         File.WriteAllLines(list, {"#EXTM3U", "a.mp3", "", Path.Combine(Path.GetDirectoryName(list), "b.mp3"), "c.mp3"})
         Using form As New Form1()
             form.Show()
@@ -79,14 +79,11 @@ Public Class Form1Tests
         End Using
     End Sub
 
-    ' Writes empty files in a new folder and gives their paths.
-    Private Shared Function WriteFiles(ParamArray names As String()) As String()
-        Dim folder = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString())).FullName
-        Dim paths = names.Select(Function(name) Path.Combine(folder, name)).ToArray()
-        For Each p In paths
-            File.WriteAllText(p, "")
-        Next
-        Return paths
+    ' Writes an empty file in a new folder and gives its path.
+    Private Shared Function WriteFile(ByVal name As String) As String
+        Dim file = Path.Combine(Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString())).FullName, name)
+        IO.File.WriteAllText(file, "")
+        Return file
     End Function
 
     ' Clicks Open (開檔) while a timer works the dialog it shows: types the path and clicks the dialog's Open, or closes it when the path is Nothing.
