@@ -4,6 +4,8 @@ Public Class Form1
 
         ' Fill docking overrides the fixed designer size, so the player resizes with the window.
         Me.AxWindowsMediaPlayer1.Dock = DockStyle.Fill
+        ' In front of the toolbar it is docked last, so it fills the area below the toolbar instead of lying under it.
+        Me.AxWindowsMediaPlayer1.BringToFront()
 
     End Sub
 

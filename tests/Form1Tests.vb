@@ -7,7 +7,7 @@ Public Class Form1Tests
         Dim form As Form1 = Global.MediaPlayer.My.MyProject.Forms.Form1
         AddHandler form.Shown, Sub()
                                    Assert.Equal(DockStyle.Fill, form.AxWindowsMediaPlayer1.Dock)
-                                   Assert.Equal(form.ClientSize, form.AxWindowsMediaPlayer1.Size)
+                                   Assert.Equal(New Drawing.Rectangle(0, form.ToolStrip1.Bottom, form.ClientSize.Width, form.ClientSize.Height - form.ToolStrip1.Bottom), form.AxWindowsMediaPlayer1.Bounds)
                                    For Each button In {form.ToolStripButton1, form.ToolStripButton2, form.ToolStripButton3, form.ToolStripButton4, form.ToolStripButton5, form.ToolStripButton6}
                                        Assert.Equal(16, button.Image.Width)
                                    Next
